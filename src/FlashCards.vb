@@ -176,42 +176,38 @@ Public Class FlashCards
 
         'First Wrong Answer
         RandomAnswerHolder(0) = RandomRadioNum.Next(0, 4)
-        If RandomAnswerHolder(0) = RandomRadio Then
-            ' Redraws until a button other than the right answer's comes up.
-            Do
-                RandomAnswerHolder(0) = RandomRadioNum.Next(0, 4)
-                If RandomAnswerHolder(0) <> RandomRadio Then
-                    WhichRadioUsedAlready(RandomAnswerHolder(0)) = True
-                    RandomRadioFilePick(0) = DisplayRandomAnswer(RandomAnswerHolder(0), RandomRadioFilePick, RightAnswerFileLine)
-                    ' -1 means the file did not open or a record read as "ERROR"; the remaining
-                    ' buttons keep their old text.
-                    If RandomRadioFilePick(0) = -1 Then
-                        Exit Sub
-                    End If
-                    WrongAnswerTextHolder = True
+        ' Redraws until a button other than the right answer's comes up.
+        Do
+            RandomAnswerHolder(0) = RandomRadioNum.Next(0, 4)
+            If RandomAnswerHolder(0) <> RandomRadio Then
+                WhichRadioUsedAlready(RandomAnswerHolder(0)) = True
+                RandomRadioFilePick(0) = DisplayRandomAnswer(RandomAnswerHolder(0), RandomRadioFilePick, RightAnswerFileLine)
+                ' -1 means the file did not open or a record read as "ERROR"; the remaining
+                ' buttons keep their old text.
+                If RandomRadioFilePick(0) = -1 Then
+                    Exit Sub
                 End If
-            Loop Until WrongAnswerTextHolder = True
-            WrongAnswerTextHolder = False
-        End If
+                WrongAnswerTextHolder = True
+            End If
+        Loop Until WrongAnswerTextHolder = True
+        WrongAnswerTextHolder = False
 
         'Second Wrong Answer
         RandomAnswerHolder(1) = RandomRadioNum.Next(0, 4)
         ' The second wrong button must differ from both the right answer's button and the first
         ' wrong one's.
-        If RandomAnswerHolder(1) = RandomRadio Or RandomAnswerHolder(1) = RandomAnswerHolder(0) Then
-            Do
-                RandomAnswerHolder(1) = RandomRadioNum.Next(0, 4)
-                If RandomAnswerHolder(1) <> RandomRadio And RandomAnswerHolder(1) <> RandomAnswerHolder(0) Then
-                    WhichRadioUsedAlready(RandomAnswerHolder(1)) = True
-                    RandomRadioFilePick(1) = DisplayRandomAnswer(RandomAnswerHolder(1), RandomRadioFilePick, RightAnswerFileLine)
-                    If RandomRadioFilePick(1) = -1 Then
-                        Exit Sub
-                    End If
-                    WrongAnswerTextHolder = True
+        Do
+            RandomAnswerHolder(1) = RandomRadioNum.Next(0, 4)
+            If RandomAnswerHolder(1) <> RandomRadio And RandomAnswerHolder(1) <> RandomAnswerHolder(0) Then
+                WhichRadioUsedAlready(RandomAnswerHolder(1)) = True
+                RandomRadioFilePick(1) = DisplayRandomAnswer(RandomAnswerHolder(1), RandomRadioFilePick, RightAnswerFileLine)
+                If RandomRadioFilePick(1) = -1 Then
+                    Exit Sub
                 End If
-            Loop Until WrongAnswerTextHolder = True
-            WrongAnswerTextHolder = False
-        End If
+                WrongAnswerTextHolder = True
+            End If
+        Loop Until WrongAnswerTextHolder = True
+        WrongAnswerTextHolder = False
 
         'Third Wrong Answer
         For WrongAnswerLooper = 0 To 3
