@@ -69,6 +69,7 @@ Public Class FlashCards
 
             ' -1 from Get_Total ends the draw with no card shown.
             If WordsTotal = -1 Then
+                FileAccess.Datafile.Close()
                 Exit Sub
             Else
                 'Word Randomly Chosen
@@ -89,6 +90,7 @@ Public Class FlashCards
                     ' A record whose character or pinyin reads "ERROR" ends the draw; the meaning
                     ' line is not checked.
                     If RandomCharacter = "ERROR" Or CharacterPinyin = "ERROR" Then
+                        FileAccess.Datafile.Close()
                         Exit Sub
                     End If
                 Next
@@ -248,7 +250,12 @@ Public Class FlashCards
             WordsTotal = CInt(FileAccess.Datafile.ReadLine())
 
             ' Every pick must differ from the right answer's record and from the picks already
-            ' stored, so with fewer than four words in the file this loop can never end.
+            ' stored, which fill the slots from the first. When those take every record, as with
+            ' fewer than four words, no pick can be found: the button is left blank and 0 returned.
+            If WordsTotal <= Array.IndexOf(RandomRadioFileLine, -1) + 1 Then
+                Call DisplayMeaning(RadioButton, "")
+                RandomMeaningNumber = True
+            End If
             Do Until RandomMeaningNumber = True
 
                 'Which Answer is randonly chosen
@@ -271,6 +278,7 @@ Public Class FlashCards
                         CharacterMeaning = FC_Functions.Get_Line()
                         If WrongWord = "ERROR" Or WrongMeaning = "ERROR" Then
                             RandomRadioPickHolder = -1 'Bad word Meaning
+                            FileAccess.Datafile.Close()
                             Return (RandomRadioPickHolder)
                         End If
                     Next

@@ -29,6 +29,23 @@ Public Class FlashCardsTests
     End Sub
 
     <Fact>
+    Public Sub StartWithThreeWordsLeavesTheFourthChoiceBlank()
+        UseWords("3" & FiveWords.Substring(1))
+        Dim Shown As String() = {}
+        ' The form lives on a thread of its own, so a draw that never ends fails the test.
+        Dim Draw As New Threading.Thread(Sub()
+                                             Using Form As New FlashCards
+                                                 Form.Show()
+                                                 Form.btnStart.PerformClick()
+                                                 Shown = Choices(Form).Select(Function(Choice) Choice.Text).OrderBy(Function(Text) Text).ToArray()
+                                             End Using
+                                         End Sub) With {.IsBackground = True}
+        Draw.Start()
+        Assert.True(Draw.Join(20000), "the draw never ended")
+        Assert.Equal({"", "èr", "sān", "yī"}.OrderBy(Function(Text) Text), Shown)
+    End Sub
+
+    <Fact>
     Public Sub ChoosingTellsWhetherTheAnswerIsRight()
         UseWords(FiveWords)
         Using Form As New FlashCards
