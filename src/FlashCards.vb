@@ -140,7 +140,7 @@ Public Class FlashCards
         RandomRadio = RandomRadioNum.Next(0, 4)
 
         'Displays the right answer on whatever radio button.
-        Call DisplayMeaning(RandomRadio, CharacterPinyin)
+        Call DisplayPinyin(RandomRadio, CharacterPinyin)
 
         'Displays the random word.
         lblCharacters.Text = RandomWordText
@@ -235,7 +235,7 @@ Public Class FlashCards
         Dim RandomMeaningNumber As Boolean = False
         Dim RandomRadioPickHolder As Integer = 0
         Dim WrongWord As String = ""
-        Dim WrongMeaning As String = ""
+        Dim WrongPinyin As String = ""
 
         Dim BadLineCheck As Boolean = False
         Dim DataFileOpen As Boolean
@@ -253,7 +253,7 @@ Public Class FlashCards
             ' stored, which fill the slots from the first. When those take every record, as with
             ' fewer than four words, no pick can be found: the button is left blank and 0 returned.
             If WordsTotal <= Array.IndexOf(RandomRadioFileLine, -1) + 1 Then
-                Call DisplayMeaning(RadioButton, "")
+                Call DisplayPinyin(RadioButton, "")
                 RandomMeaningNumber = True
             End If
             Do Until RandomMeaningNumber = True
@@ -261,9 +261,9 @@ Public Class FlashCards
                 'Which Answer is randonly chosen
                 RandomRadioPickHolder = RandomWordNum.Next(1, (WordsTotal + 1))
 
-                'move to that place in the file to display the meaning.
-                'make sure line where meaning is not same as current word displayed
-                'make sure line where meaning is not same as lines used on other radio buttons.
+                'move to that place in the file to display the pinyin.
+                'make sure line where pinyin is not same as current word displayed
+                'make sure line where pinyin is not same as lines used on other radio buttons.
 
                 If RandomRadioPickHolder <> RightAnswerFileLine And Not RandomRadioPickHolder = RandomRadioFileLine(0) And Not RandomRadioPickHolder = RandomRadioFileLine(1) And Not RandomRadioPickHolder = RandomRadioFileLine(2) Then
 
@@ -272,20 +272,18 @@ Public Class FlashCards
                     ' variables; for a pick of 5, fifteen lines are read.
                     For WordLine As Double = 1 To RandomRadioPickHolder
                         WrongWord = FC_Functions.Get_Line()
-                        WrongMeaning = FC_Functions.Get_Line()
+                        WrongPinyin = FC_Functions.Get_Line()
                         ' The third line goes into the form's CharacterMeaning field, so after
                         ' this call it holds the last wrong word's meaning.
                         CharacterMeaning = FC_Functions.Get_Line()
-                        If WrongWord = "ERROR" Or WrongMeaning = "ERROR" Then
+                        If WrongWord = "ERROR" Or WrongPinyin = "ERROR" Then
                             RandomRadioPickHolder = -1 'Bad word Meaning
                             FileAccess.Datafile.Close()
                             Return (RandomRadioPickHolder)
                         End If
                     Next
 
-                    ' WrongMeaning holds the record's second line, the pinyin, so wrong choices
-                    ' take the same form as the right one.
-                    Call DisplayMeaning(RadioButton, WrongMeaning)
+                    Call DisplayPinyin(RadioButton, WrongPinyin)
                     RandomMeaningNumber = True
                 End If
             Loop
@@ -295,22 +293,22 @@ Public Class FlashCards
     End Function
 
     '========================================
-    'DisplayMeaning() Displays the meaning on the RandomSelected Radio button
-    '   (double RadioButton, string Charactermeaning)
+    'DisplayPinyin() Displays the pinyin on the RandomSelected Radio button
+    '   (double RadioButton, string Pinyin)
     'Returns nothing
 
-    Sub DisplayMeaning(ByVal RadioButton As Double, ByVal Charactermeaning As String)
-        'Displays the random word's meaning on which ever radio it is passed to be displayed on.
+    Sub DisplayPinyin(ByVal RadioButton As Double, ByVal Pinyin As String)
+        'Displays the random word's pinyin on which ever radio it is passed to be displayed on.
         Select Case RadioButton
             ' Numbers 0 to 3 map to rbutton1 to rbutton4; any other number changes no button.
             Case 0
-                rbutton1.Text = Charactermeaning
+                rbutton1.Text = Pinyin
             Case 1
-                rbutton2.Text = Charactermeaning
+                rbutton2.Text = Pinyin
             Case 2
-                rbutton3.Text = Charactermeaning
+                rbutton3.Text = Pinyin
             Case 3
-                rbutton4.Text = Charactermeaning
+                rbutton4.Text = Pinyin
         End Select
 
     End Sub
