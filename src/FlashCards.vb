@@ -49,9 +49,6 @@ Public Class FlashCards
         Dim WordLine As Double
         Dim WordsTotal As Integer = 0
 
-        'Random numbers used for the Word Chosen.
-        Dim RandomWordNum As New Random
-
         ' Kept so the wrong answers can skip this record.
         Dim Word_File_Line As Double = 0 'Holds the FileLine for the Right Answer
         Dim AnswerReturnFromRightAnswerRadio As Integer = 0
@@ -165,9 +162,9 @@ Public Class FlashCards
         ' one is placed.
         Dim WhichRadioUsedAlready(4) As Boolean 'holds values of radio buttons that are used in a loop.
         Dim WrongAnswerLooper As Integer 'used to hold looper size
-        Dim WrongAnswerTextHolder As Boolean ' used to ensure no duplicate answers are displayed
+        Dim WrongAnswerDisplayed As Boolean ' set once the wrong answer is displayed
 
-        WrongAnswerTextHolder = False
+        WrongAnswerDisplayed = False
 
         'populates array to make sure no duplicate answers are entered
         RandomRadioFilePick(0) = -1
@@ -189,10 +186,10 @@ Public Class FlashCards
                 If RandomRadioFilePick(0) = -1 Then
                     Exit Sub
                 End If
-                WrongAnswerTextHolder = True
+                WrongAnswerDisplayed = True
             End If
-        Loop Until WrongAnswerTextHolder = True
-        WrongAnswerTextHolder = False
+        Loop Until WrongAnswerDisplayed = True
+        WrongAnswerDisplayed = False
 
         'Second Wrong Answer
         RandomAnswerHolder(1) = RandomRadioNum.Next(0, 4)
@@ -206,10 +203,10 @@ Public Class FlashCards
                 If RandomRadioFilePick(1) = -1 Then
                     Exit Sub
                 End If
-                WrongAnswerTextHolder = True
+                WrongAnswerDisplayed = True
             End If
-        Loop Until WrongAnswerTextHolder = True
-        WrongAnswerTextHolder = False
+        Loop Until WrongAnswerDisplayed = True
+        WrongAnswerDisplayed = False
 
         'Third Wrong Answer
         For WrongAnswerLooper = 0 To 3
@@ -232,12 +229,11 @@ Public Class FlashCards
     Function DisplayRandomAnswer(ByVal RadioButton As Double, ByVal RandomRadioFileLine() As Integer, ByVal RightAnswerFileLine As Double) As Integer
 
         Dim WordsTotal As Integer = 0
-        Dim RandomMeaningNumber As Boolean = False
+        Dim PinyinDisplayed As Boolean = False
         Dim RandomRadioPickHolder As Integer = 0
         Dim WrongWord As String = ""
         Dim WrongPinyin As String = ""
 
-        Dim BadLineCheck As Boolean = False
         Dim DataFileOpen As Boolean
 
         DataFileOpen = FileAccess.Open_file("words.txt")
@@ -254,9 +250,9 @@ Public Class FlashCards
             ' fewer than four words, no pick can be found: the button is left blank and 0 returned.
             If WordsTotal <= Array.IndexOf(RandomRadioFileLine, -1) + 1 Then
                 Call DisplayPinyin(RadioButton, "")
-                RandomMeaningNumber = True
+                PinyinDisplayed = True
             End If
-            Do Until RandomMeaningNumber = True
+            Do Until PinyinDisplayed = True
 
                 'Which Answer is randonly chosen
                 RandomRadioPickHolder = RandomWordNum.Next(1, (WordsTotal + 1))
@@ -284,7 +280,7 @@ Public Class FlashCards
                     Next
 
                     Call DisplayPinyin(RadioButton, WrongPinyin)
-                    RandomMeaningNumber = True
+                    PinyinDisplayed = True
                 End If
             Loop
         End If
